@@ -3,6 +3,7 @@ Imports System.Globalization
 
 
 Public Class Form1
+    Dim mohammad(), fatemeh(), ali(), hasan(), hosein(), sajad(), bager(), sadegh(), kazem(), reza(), tagi(), nagi(), hasan2(), mahdi() As String
 
     ''' <summary>
     ''' Loads the fourteen saying files from the program folder and fills one list per tab, in file
@@ -23,48 +24,48 @@ Public Class Form1
         ' locale. A UTF-8 file would show garbled letters. The bytes are re-encoded to UTF-16 for
         ' the GetString call below.
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        ' Splitting on CR alone leaves the LF of each CRLF pair at the start of the next item. A
-        ' trailing line break gives a final blank item, and an empty file gives one blank item.
-        mohammad = unicode.GetString(ansiBytes).Split(vbCr)
+        ' Splitting on CRLF gives one item per line of the file. A trailing line break gives a
+        ' final blank item, and an empty file gives one blank item.
+        mohammad = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\aa2.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        fatemeh = unicode.GetString(ansiBytes).Split(vbCr)
+        fatemeh = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a1.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        ali = unicode.GetString(ansiBytes).Split(vbCr)
+        ali = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a2.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        hasan = unicode.GetString(ansiBytes).Split(vbCr)
+        hasan = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a3.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        hosein = unicode.GetString(ansiBytes).Split(vbCr)
+        hosein = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a4.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        sajad = unicode.GetString(ansiBytes).Split(vbCr)
+        sajad = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a5.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        bager = unicode.GetString(ansiBytes).Split(vbCr)
+        bager = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a6.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        sadegh = unicode.GetString(ansiBytes).Split(vbCr)
+        sadegh = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a7.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        kazem = unicode.GetString(ansiBytes).Split(vbCr)
+        kazem = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a8.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        reza = unicode.GetString(ansiBytes).Split(vbCr)
+        reza = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a9.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        tagi = unicode.GetString(ansiBytes).Split(vbCr)
+        tagi = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a10.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        nagi = unicode.GetString(ansiBytes).Split(vbCr)
+        nagi = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a11.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        hasan2 = unicode.GetString(ansiBytes).Split(vbCr)
+        hasan2 = Split(unicode.GetString(ansiBytes), vbCrLf)
         wholeFileBytes = IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\a12.txt")
         ansiBytes = System.Text.Encoding.Convert(Encoding.Default, Encoding.Unicode, wholeFileBytes)
-        mahdi = unicode.GetString(ansiBytes).Split(vbCr)
+        mahdi = Split(unicode.GetString(ansiBytes), vbCrLf)
         ' Every split item is added, blank ones included, so the list keeps one row per line of
         ' the file.
         For i As Integer = 0 To mohammad.Length - 1

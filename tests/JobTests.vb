@@ -1,0 +1,56 @@
+' The three jobs, each through the main form as the program creates it (its default instance).
+Public Class JobTests
+
+    ' Runs a test on a thread of its own, where My.Forms gives a new main form, and closes it.
+    Private Shared Sub WithMainForm(test As Action(Of Form1))
+        Dim failure As Exception = Nothing
+        Dim thread As New Threading.Thread(
+            Sub()
+                Try
+                    My.Forms.Form1.Show()
+                    test(My.Forms.Form1)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    My.Forms.Form1.Close()
+                End Try
+            End Sub)
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    <Fact>
+    Public Sub Start_FillsEachListWithItsFileLinesInOrder()
+        WithMainForm(
+            Sub(main)
+                For Each list In {Tuple.Create(main.ListBox7, "a5.txt"), Tuple.Create(main.ListBox2, "aa2.txt")}
+                    Dim bytes = IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, list.Item2))
+                    Dim lines = Text.Encoding.GetEncoding(1256).GetString(bytes).Split({vbCrLf}, StringSplitOptions.None)
+                    Assert.Equal(lines, list.Item1.Items.Cast(Of String)())
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClick_ShowsTheRowInAMessageBox()
+        WithMainForm(
+            Sub(main)
+                main.ListBox3.SelectedIndex = 1
+                Dim shown As String = Nothing
+                Dim closer As New Timer With {.Interval = 100}
+                AddHandler closer.Tick,
+                    Sub()
+                        For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                            shown = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                            box.Close()
+                        Next
+                    End Sub
+                closer.Start()
+                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.ListBox3, {EventArgs.Empty})
+                closer.Stop()
+                Assert.Equal(main.ListBox3.Items(1), shown)
+            End Sub)
+    End Sub
+End Class
