@@ -53,4 +53,19 @@ Public Class JobTests
                 Assert.Equal(main.ListBox3.Items(1), shown)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Button_ShowsTheSelectedSayingOnTheDesktop_AgainAfterClose()
+        WithMainForm(
+            Sub(main)
+                main.TabControl1.SelectedIndex = 6
+                main.ListBox7.SelectedIndex = 1
+                main.Button1.PerformClick()
+                Assert.Equal(main.ListBox7.SelectedItem, My.Forms.d.Label1.Text)
+                My.Forms.d.Close()
+                main.Button1.PerformClick()
+                Assert.True(My.Forms.d.Visible)
+                My.Forms.d.Close()
+            End Sub)
+    End Sub
 End Class
