@@ -26,8 +26,8 @@ Public Class JobTests
         WithMainForm(
             Sub(main)
                 For Each list In {Tuple.Create(main.ListBox7, "a5.txt"), Tuple.Create(main.ListBox2, "aa2.txt")}
-                    Dim bytes = IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, list.Item2))
-                    Dim lines = Text.Encoding.GetEncoding(1256).GetString(bytes).Split({vbCrLf}, StringSplitOptions.None)
+                    ' a5.txt ends in a line break, as files saved on Windows do, and aa2.txt does not.
+                    Dim lines = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, list.Item2), Text.Encoding.GetEncoding(1256))
                     Assert.Equal(lines, list.Item1.Items.Cast(Of String)())
                 Next
             End Sub)
